@@ -1,0 +1,3 @@
+Public Class wate
+
+End Class
