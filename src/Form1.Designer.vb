@@ -26,13 +26,13 @@ Partial Class Form1
         Me.CopyBackgroundsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RegisterMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.xitMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ExitMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CopyBackgroundsMenuItem, Me.RegisterMenuItem, Me.HelpMenuItem, Me.xitMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CopyBackgroundsMenuItem, Me.RegisterMenuItem, Me.HelpMenuItem, Me.ExitMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(584, 24)
@@ -57,11 +57,11 @@ Partial Class Form1
         Me.HelpMenuItem.Size = New System.Drawing.Size(44, 20)
         Me.HelpMenuItem.Text = "Help"
         '
-        'xitMenuItem
+        'ExitMenuItem
         '
-        Me.xitMenuItem.Name = "xitMenuItem"
-        Me.xitMenuItem.Size = New System.Drawing.Size(37, 20)
-        Me.xitMenuItem.Text = "Exit"
+        Me.ExitMenuItem.Name = "ExitMenuItem"
+        Me.ExitMenuItem.Size = New System.Drawing.Size(37, 20)
+        Me.ExitMenuItem.Text = "Exit"
         '
         'Form1
         '
@@ -83,5 +83,5 @@ Partial Class Form1
     Friend WithEvents CopyBackgroundsMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RegisterMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HelpMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents xitMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

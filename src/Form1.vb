@@ -40,7 +40,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub xitMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles xitMenuItem.Click
+    Private Sub ExitMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ExitMenuItem.Click
         Close()
 
     End Sub

@@ -35,7 +35,7 @@ Partial Class Secure1
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MyCmptrMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.xitMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ExitMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -133,7 +133,7 @@ Partial Class Secure1
         '
         'ExitToolStripMenuItem
         '
-        Me.ExitToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MyCmptrMenuItem, Me.xitMenuItem})
+        Me.ExitToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MyCmptrMenuItem, Me.ExitMenuItem})
         Me.ExitToolStripMenuItem.Name = "ExitToolStripMenuItem"
         Me.ExitToolStripMenuItem.Size = New System.Drawing.Size(37, 20)
         Me.ExitToolStripMenuItem.Text = "Exit"
@@ -144,11 +144,11 @@ Partial Class Secure1
         Me.MyCmptrMenuItem.Size = New System.Drawing.Size(152, 22)
         Me.MyCmptrMenuItem.Text = "My Computer"
         '
-        'xitMenuItem
+        'ExitMenuItem
         '
-        Me.xitMenuItem.Name = "xitMenuItem"
-        Me.xitMenuItem.Size = New System.Drawing.Size(152, 22)
-        Me.xitMenuItem.Text = "Exit"
+        Me.ExitMenuItem.Name = "ExitMenuItem"
+        Me.ExitMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.ExitMenuItem.Text = "Exit"
         '
         'Secure1
         '
@@ -187,5 +187,5 @@ Partial Class Secure1
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MyCmptrMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents xitMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

@@ -49,7 +49,7 @@ Public Class Secure1
 
     End Sub
 
-    Private Sub xitMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles xitMenuItem.Click
+    Private Sub ExitMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ExitMenuItem.Click
         Close()
 
     End Sub

@@ -25,8 +25,8 @@ Partial Class zhelp
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(zhelp))
         Me.RichTextBox1 = New System.Windows.Forms.RichTextBox()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
-        Me.xzitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.xitToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ExitToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -45,25 +45,25 @@ Partial Class zhelp
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.xzitToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ExitToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(567, 24)
         Me.MenuStrip1.TabIndex = 1
         Me.MenuStrip1.Text = "MenuStrip1"
         '
-        'xzitToolStripMenuItem
+        'ExitToolStripMenuItem
         '
-        Me.xzitToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.xitToolStripMenuItem1})
-        Me.xzitToolStripMenuItem.Name = "xzitToolStripMenuItem"
-        Me.xzitToolStripMenuItem.Size = New System.Drawing.Size(38, 20)
-        Me.xzitToolStripMenuItem.Text = "Exit"
+        Me.ExitToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ExitToolStripMenuItem1})
+        Me.ExitToolStripMenuItem.Name = "ExitToolStripMenuItem"
+        Me.ExitToolStripMenuItem.Size = New System.Drawing.Size(38, 20)
+        Me.ExitToolStripMenuItem.Text = "Exit"
         '
-        'xitToolStripMenuItem1
+        'ExitToolStripMenuItem1
         '
-        Me.xitToolStripMenuItem1.Name = "xitToolStripMenuItem1"
-        Me.xitToolStripMenuItem1.Size = New System.Drawing.Size(93, 22)
-        Me.xitToolStripMenuItem1.Text = "Exit"
+        Me.ExitToolStripMenuItem1.Name = "ExitToolStripMenuItem1"
+        Me.ExitToolStripMenuItem1.Size = New System.Drawing.Size(93, 22)
+        Me.ExitToolStripMenuItem1.Text = "Exit"
         '
         'zhelp
         '
@@ -85,6 +85,6 @@ Partial Class zhelp
     End Sub
     Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
-    Friend WithEvents xzitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents xitToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
 End Class

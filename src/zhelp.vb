@@ -1,6 +1,6 @@
 Public Class zhelp
 
-    Private Sub xitToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles xitToolStripMenuItem1.Click
+    Private Sub ExitToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem1.Click
         Close()
     End Sub
 

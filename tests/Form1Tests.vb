@@ -48,7 +48,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub ExitClosesForm1()
         Dim main As Form1 = Start()
-        main.xitMenuItem.PerformClick()
+        main.ExitMenuItem.PerformClick()
         Assert.True(main.IsDisposed)
     End Sub
 
@@ -90,7 +90,7 @@ Public Class Form1Tests
         Dim help As zhelp = Forms.zhelp
         Assert.True(help.Visible)
         Assert.Equal(New ComponentModel.ComponentResourceManager(GetType(zhelp)).GetString("RichTextBox1.Text"), help.RichTextBox1.Text)
-        help.xitToolStripMenuItem1.PerformClick()
+        help.ExitToolStripMenuItem1.PerformClick()
         Assert.True(help.IsDisposed)
     End Sub
 
