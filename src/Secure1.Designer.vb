@@ -34,7 +34,7 @@ Partial Class Secure1
         Me.Label1 = New System.Windows.Forms.Label()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MyCmptrMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MyComputerMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExitMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
@@ -133,16 +133,16 @@ Partial Class Secure1
         '
         'ExitToolStripMenuItem
         '
-        Me.ExitToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MyCmptrMenuItem, Me.ExitMenuItem})
+        Me.ExitToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MyComputerMenuItem, Me.ExitMenuItem})
         Me.ExitToolStripMenuItem.Name = "ExitToolStripMenuItem"
         Me.ExitToolStripMenuItem.Size = New System.Drawing.Size(37, 20)
         Me.ExitToolStripMenuItem.Text = "Exit"
         '
-        'MyCmptrMenuItem
+        'MyComputerMenuItem
         '
-        Me.MyCmptrMenuItem.Name = "MyCmptrMenuItem"
-        Me.MyCmptrMenuItem.Size = New System.Drawing.Size(152, 22)
-        Me.MyCmptrMenuItem.Text = "My Computer"
+        Me.MyComputerMenuItem.Name = "MyComputerMenuItem"
+        Me.MyComputerMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.MyComputerMenuItem.Text = "My Computer"
         '
         'ExitMenuItem
         '
@@ -186,6 +186,6 @@ Partial Class Secure1
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MyCmptrMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MyComputerMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

@@ -41,7 +41,7 @@ Public Class Secure1
 
     End Sub
 
-    Private Sub MyCmptrMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MyCmptrMenuItem.Click
+    Private Sub MyComputerMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MyComputerMenuItem.Click
         Dim myComputer As String
 
         myComputer = My.Computer.Name
