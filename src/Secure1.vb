@@ -42,10 +42,7 @@ Public Class Secure1
     End Sub
 
     Private Sub MyComputerMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MyComputerMenuItem.Click
-        Dim myComputer As String
-
-        myComputer = My.Computer.Name
-        MsgBox("Send this when ordering " & vbCr & myComputer.ToString())
+        MsgBox("Send this when ordering " & vbCr & My.Computer.Name)
 
     End Sub
 
